@@ -158,4 +158,38 @@ Partial Public Class Form1
             MyBase.Dispose(disposing)
         End Try
     End Sub
+
+    ''' <summary>
+    ''' A coefficient picked from the tables goes into "Coff. di aderenza".
+    ''' </summary>
+    Private Sub RadioButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
+            RadioButton1.Click, RadioButton2.Click, RadioButton3.Click, RadioButton4.Click, RadioButton5.Click, RadioButton6.Click,
+            RadioButton7.Click, RadioButton8.Click, RadioButton9.Click, RadioButton10.Click, RadioButton11.Click, RadioButton12.Click,
+            RadioButton13.Click, RadioButton14.Click, RadioButton15.Click, RadioButton16.Click, RadioButton17.Click, RadioButton18.Click,
+            RadioButton19.Click, RadioButton20.Click, RadioButton21.Click, RadioButton22.Click, RadioButton23.Click, RadioButton24.Click,
+            RadioButton25.Click, RadioButton26.Click, RadioButton27.Click, RadioButton28.Click, RadioButton29.Click, RadioButton30.Click,
+            RadioButton31.Click, RadioButton32.Click, RadioButton33.Click, RadioButton34.Click, RadioButton35.Click, RadioButton36.Click,
+            RadioButton37.Click, RadioButton38.Click, RadioButton39.Click, RadioButton40.Click, RadioButton41.Click, RadioButton42.Click,
+            RadioButton43.Click, RadioButton44.Click, RadioButton45.Click, RadioButton46.Click, RadioButton47.Click, RadioButton48.Click,
+            RadioButton49.Click, RadioButton50.Click, RadioButton51.Click, RadioButton52.Click, RadioButton53.Click, RadioButton54.Click,
+            RadioButton55.Click, RadioButton56.Click, RadioButton57.Click, RadioButton58.Click, RadioButton59.Click, RadioButton60.Click,
+            RadioButton61.Click, RadioButton62.Click, RadioButton63.Click, RadioButton64.Click, RadioButton65.Click, RadioButton66.Click
+        TextBox2.Text = CType(sender, RadioButton).Text
+    End Sub
+
+    ''' <summary>
+    ''' Speed from the skid mark length L [m] and the coefficient f: v = sqrt(2 g f L).
+    ''' Val reads only a decimal point, so a decimal comma is turned into one first.
+    ''' </summary>
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Dim L As Double = Val(TextBox1.Text.Replace(",", "."))
+        Dim f As Double = Val(TextBox2.Text.Replace(",", "."))
+        Dim v As Double = Math.Sqrt(2 * 9.81 * f * L)
+        TextBox3.Text = Format(v, "0.00")
+        TextBox4.Text = Format(v * 3.6, "0.00")
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Me.Close()
+    End Sub
 End Class
